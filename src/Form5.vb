@@ -30,11 +30,8 @@ Public Class Form5
         End If
         kisyuCount()
     End Sub
-    ''' <summary>
-    ''' Handles CheckStateChanged rather than CheckedChanged. For a two-state box both fire on the
-    ''' same changes.
-    ''' </summary>
-    Private Sub CheckBox2_CheckStateChanged(sender As Object, e As EventArgs) Handles CheckBox2.CheckStateChanged
+
+    Private Sub CheckBox2_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox2.CheckedChanged
         If CheckBox2.Checked Then
             CheckBox2.BackColor = Color.LightGoldenrodYellow
             kisyuFlag(1) = True
