@@ -28,7 +28,7 @@ Public Class Form1
         lab2 = {Label7, Label8, Label9, Label10, Label11, Label12}
 
         ' The first line names the columns.
-        Dim lines() As String = IO.File.ReadAllLines(IO.Path.Combine(Application.StartupPath, "stations.csv"))
+        Dim lines() As String = IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "stations.csv"))
         For i = 1 To lines.Length - 1
             csvData.Add(lines(i).Split(","c))
         Next

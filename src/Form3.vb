@@ -1,7 +1,7 @@
 Public Class Form3
 
     Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        WebBrowser1.Navigate(IO.Path.Combine(Application.StartupPath, "map.html"))
+        WebBrowser1.Navigate(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "map.html"))
     End Sub
 
     Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
