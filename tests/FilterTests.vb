@@ -15,6 +15,17 @@ Public Class FilterTests
     Private ReadOnly forms As 見え見えくん.My.MyProject.MyForms = 見え見えくん.My.MyProject.Forms
     Private ReadOnly console As TextWriter = System.Console.Out
     Private ReadOnly printed As New StringWriter()
+    ''' <summary>
+    ''' The marker call for each station of stations.csv in its order; the first is the FPM-377 station.
+    ''' </summary>
+    Private Shared ReadOnly everyStation As String() = {"eval ('addMarker(""43.08"",""141.34"",""札幌北"",""1"")');",
+        "eval ('addMarker(""38.26"",""140.88"",""仙台中央"",""2"")');",
+        "eval ('addMarker(""35.69"",""139.70"",""新宿"",""3"")');",
+        "eval ('addMarker(""35.09"",""136.88"",""名古屋港"",""4"")');",
+        "eval ('addMarker(""34.69"",""135.50"",""大阪中央"",""5"")');",
+        "eval ('addMarker(""34.39"",""132.45"",""広島西"",""6"")');",
+        "eval ('addMarker(""33.61"",""130.42"",""福岡東"",""2"")');",
+        "eval ('addMarker(""26.21"",""127.68"",""那覇"",""5"")');"}
 
     Public Sub New()
         System.Console.SetOut(printed)
@@ -57,14 +68,7 @@ Public Class FilterTests
     Public Sub StartMarksEveryStationAndShowsSixModels()
         Assert.True(forms.Form1.Visible)
         Assert.True(forms.Form3.Visible)
-        Assert.Equal({"eval ('addMarker(""43.08"",""141.34"",""札幌北"",""1"")');",
-                      "eval ('addMarker(""38.26"",""140.88"",""仙台中央"",""2"")');",
-                      "eval ('addMarker(""35.69"",""139.70"",""新宿"",""3"")');",
-                      "eval ('addMarker(""35.09"",""136.88"",""名古屋港"",""4"")');",
-                      "eval ('addMarker(""34.69"",""135.50"",""大阪中央"",""5"")');",
-                      "eval ('addMarker(""34.39"",""132.45"",""広島西"",""6"")');",
-                      "eval ('addMarker(""33.61"",""130.42"",""福岡東"",""2"")');",
-                      "eval ('addMarker(""26.21"",""127.68"",""那覇"",""5"")');"}, Scripts())
+        Assert.Equal(everyStation, Scripts())
         Assert.Equal("表示中の測定局：8局", forms.Form3.Label1.Text)
         Assert.Equal("111111", forms.Form5.kisyuCode)
         Assert.Equal({"FPM-377", "PM-712", "FH62C14", "APDA-3750A", "SHARP 5030", "FPM準拠"}, Legend())
@@ -89,14 +93,7 @@ Public Class FilterTests
         Assert.Equal(Color.MintCream, forms.Form5.CheckBox1.BackColor)
         Assert.Equal("011111", forms.Form5.kisyuCode)
         Assert.Equal({"PM-712", "FH62C14", "APDA-3750A", "SHARP 5030", "FPM準拠", ""}, Legend())
-        Assert.Equal({"eval ('clearMarker()');",
-                      "eval ('addMarker(""38.26"",""140.88"",""仙台中央"",""2"")');",
-                      "eval ('addMarker(""35.69"",""139.70"",""新宿"",""3"")');",
-                      "eval ('addMarker(""35.09"",""136.88"",""名古屋港"",""4"")');",
-                      "eval ('addMarker(""34.69"",""135.50"",""大阪中央"",""5"")');",
-                      "eval ('addMarker(""34.39"",""132.45"",""広島西"",""6"")');",
-                      "eval ('addMarker(""33.61"",""130.42"",""福岡東"",""2"")');",
-                      "eval ('addMarker(""26.21"",""127.68"",""那覇"",""5"")');"}, Scripts())
+        Assert.Equal({"eval ('clearMarker()');"}.Concat(everyStation.Skip(1)), Scripts())
         Assert.Equal("表示中の測定局：7局", forms.Form3.Label1.Text)
     End Sub
 
