@@ -70,7 +70,7 @@ Namespace Mono.WebKit
         Public Property TypeName As String Implements IRemotingTypeInfo.TypeName
 
         Public Function CanCastTo(fromType As Type, o As Object) As Boolean Implements IRemotingTypeInfo.CanCastTo
-            Return True
+            Return fromType.Namespace.StartsWith("Mono.WebBrowser")
         End Function
     End Class
 End Namespace
