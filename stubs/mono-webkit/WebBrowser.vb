@@ -13,6 +13,7 @@ Imports System.Runtime.Remoting.Activation
 Imports System.Runtime.Remoting.Messaging
 Imports System.Runtime.Remoting.Proxies
 Imports System.Runtime.Remoting.Services
+Imports System.Windows.Forms
 
 Namespace Mono.WebKit
     <EngineProxyAttribute()>
@@ -46,7 +47,12 @@ Namespace Mono.WebKit
             Dim methodCall = CType(msg, IMethodCallMessage)
             Dim result As Object = Nothing
             Select Case methodCall.MethodName
-                Case "Load", "get_Initialized"
+                Case "Load"
+                    ' Mono cannot call through this proxy while it shuts down, so the control's
+                    ' finalizer, which would call Shutdown then, is turned off.
+                    GC.SuppressFinalize(Control.FromHandle(CType(methodCall.GetArg(0), IntPtr)))
+                    result = True
+                Case "get_Initialized"
                     result = True
                 Case "get_Navigation", "get_Document"
                     result = GetTransparentProxy()
