@@ -211,10 +211,9 @@ Public Class Form5
             dspCnt = dspCnt + 1
         End If
 
-        ' Counts down from 5 and hides slots kisyuCnt through 5. With kisyuCnt = 4 it hides 5 and
-        ' 4; with kisyuCnt of 6 or more it hides nothing. Slots below kisyuCnt are left as they
-        ' are.
-        For i = 5 To Form1.kisyuCnt Step -1
+        ' Counts down from 5 and hides slots dspCnt through 5, the ones that no ticked model filled.
+        ' With 4 filled it hides 5 and 4; with all 6 filled it hides nothing.
+        For i = 5 To dspCnt Step -1
             Form1.pic2(i).Visible = False
             Form1.lab1(i).Visible = False
             Form1.lab2(i).Visible = False

@@ -95,6 +95,10 @@ Public Class FilterTests
         Assert.Equal({"PM-712", "FH62C14", "APDA-3750A", "SHARP 5030", "FPM準拠", ""}, Legend())
         Assert.Equal({"eval ('clearMarker()');"}.Concat(everyStation.Skip(1)), Scripts())
         Assert.Equal("表示中の測定局：7局", forms.Form3.Label1.Text)
+
+        forms.Form5.CheckBox2.Checked = False
+
+        Assert.Equal({"FH62C14", "APDA-3750A", "SHARP 5030", "FPM準拠", "", ""}, Legend())
     End Sub
 
     <Fact>
