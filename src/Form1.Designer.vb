@@ -205,7 +205,7 @@ Partial Class Form1
         Me.Label6.Location = New System.Drawing.Point(52, 155)
         Me.Label6.Name = "Label6"
         Me.Label6.TabIndex = 16
-        Me.Label6.Text = "FPM準拠"
+        Me.Label6.Text = "FRM準拠"
         '
         'Label12
         '

@@ -204,7 +204,7 @@ Public Class Form5
 
         If dspCnt < Form1.kisyuCnt And kisyuFlag(5) Then
             Form1.pic2(dspCnt).Image = My.Resources.imageK66
-            Form1.lab1(dspCnt).Text = "FPM準拠"
+            Form1.lab1(dspCnt).Text = "FRM準拠"
             Form1.pic2(dspCnt).Visible = True
             Form1.lab1(dspCnt).Visible = True
             Form1.lab2(dspCnt).Visible = True

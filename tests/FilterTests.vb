@@ -71,7 +71,7 @@ Public Class FilterTests
         Assert.Equal(everyStation, Scripts())
         Assert.Equal("表示中の測定局：8局", forms.Form3.Label1.Text)
         Assert.Equal("111111", forms.Form5.kisyuCode)
-        Assert.Equal({"FPM-377", "PM-712", "FH62C14", "APDA-3750A", "SHARP 5030", "FPM準拠"}, Legend())
+        Assert.Equal({"FPM-377", "PM-712", "FH62C14", "APDA-3750A", "SHARP 5030", "FRM準拠"}, Legend())
     End Sub
 
     <Fact>
@@ -92,13 +92,13 @@ Public Class FilterTests
 
         Assert.Equal(Color.MintCream, forms.Form5.CheckBox1.BackColor)
         Assert.Equal("011111", forms.Form5.kisyuCode)
-        Assert.Equal({"PM-712", "FH62C14", "APDA-3750A", "SHARP 5030", "FPM準拠", ""}, Legend())
+        Assert.Equal({"PM-712", "FH62C14", "APDA-3750A", "SHARP 5030", "FRM準拠", ""}, Legend())
         Assert.Equal({"eval ('clearMarker()');"}.Concat(everyStation.Skip(1)), Scripts())
         Assert.Equal("表示中の測定局：7局", forms.Form3.Label1.Text)
 
         forms.Form5.CheckBox2.Checked = False
 
-        Assert.Equal({"FH62C14", "APDA-3750A", "SHARP 5030", "FPM準拠", "", ""}, Legend())
+        Assert.Equal({"FH62C14", "APDA-3750A", "SHARP 5030", "FRM準拠", "", ""}, Legend())
     End Sub
 
     <Fact>
